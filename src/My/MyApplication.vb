@@ -31,7 +31,7 @@ Partial Class MyApplication
 
                 Using sr As New IO.StreamReader(System.AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
                     Dim message As String
-                    message = sr.ReadToEnd()
+                    message = sr.ReadLine()
                     opts = message.Split("|"c)
                     sr.Close()
                 End Using

@@ -1,0 +1,142 @@
+Imports System.Threading
+Imports SlipChecks
+
+''' <summary>
+''' Runs each test on one UI thread (My.Forms keeps its forms per thread) against a fresh copy of
+''' the bundled database, with the licence state the test needs set in its own settings.
+''' </summary>
+Public Module TestApp
+
+    Private ReadOnly Queue As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    ''' <summary>Runs the body on the single UI thread and rethrows what it threw.</summary>
+    Public Sub OnUi(ByVal body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each work In Queue.GetConsumingEnumerable()
+                                          work()
+                                      Next
+                                  End Sub) With {.IsBackground = True}
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            Queue.Add(Sub()
+                          Try
+                              body()
+                          Catch ex As Exception
+                              failure = ex
+                          Finally
+                              done.Set()
+                          End Try
+                      End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>A fresh database in its own folder, the licence of this year, the settings' defaults.</summary>
+    Public Function FreshDatabase() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "slipchecks-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllBytes(Path.Combine(folder, "SlipChecks.mdb"), SlipChecks.My.Resources.SlipChecks)
+        Dim s = SlipChecks.My.MySettings.Default
+        s.Reset()
+        s.str_db_path = folder
+        s.str_security = Today.Year
+        s.product_key = "XXXX-XXXX-XXXX-XXXX"
+        s.str_startup_path = folder
+        s.Save()
+        If ClassCon.sqlcon.State <> ConnectionState.Closed Then ClassCon.sqlcon.Close()
+        ClassCon.sqlcon.ConnectionString = ClassCon.ConnectionString()
+        ClassCon.sqlcon.Open()
+        Return folder
+    End Function
+
+    ''' <summary>Logs in through LoginForm as the first login, which opens the main menu.</summary>
+    Public Sub Login(Optional ByVal user As String = "admin", Optional ByVal pass As String = "admin")
+        Dim login = SlipChecks.My.MyProject.Forms.LoginForm
+        login.Show()
+        login.TxtUsername.Text = user
+        login.TxtPassword.Text = pass
+        Handler(login, "OK_Click")
+    End Sub
+
+    ''' <summary>Closes every form the test opened, so that the next test gets new ones.</summary>
+    Public Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Calls a form's own event handler (most are private), as a click does.</summary>
+    Public Sub Handler(ByVal target As Object, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        Try
+            m.Invoke(target, New Object() {Nothing, If(e, EventArgs.Empty)})
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    ''' <summary>Reads or writes a form's private field.</summary>
+    Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
+    End Function
+
+    Public Function Scalar(ByVal sql As String) As Object
+        ' the program's own OleDb stand-in (System.Data has a type of the same name)
+        Dim c As Object = Activator.CreateInstance(GetType(ClassCon).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, ClassCon.sqlcon)
+        Return c.ExecuteScalar()
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers the modal dialogs (message boxes, input boxes) that the code under test opens, in
+''' order, and keeps their texts.
+''' </summary>
+Public Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly _answers As Queue(Of Object)
+    Private WithEvents _timer As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    ''' <param name="answers">a DialogResult for a message box, a String for an input box</param>
+    Public Sub New(ParamArray answers() As Object)
+        _answers = New Queue(Of Object)(answers)
+        _timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs) Handles _timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse f.GetType().Assembly Is GetType(ClassCon).Assembly Then Continue For
+            Dim answer As Object = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+            Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Texts.Add(f.Text & ": " & If(message IsNot Nothing, CStr(message.GetValue(f)), String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))))
+            If TypeOf answer Is String Then
+                Dim box = AllControls(f).OfType(Of TextBox).First()
+                box.Text = CStr(answer)
+                f.DialogResult = DialogResult.OK
+                Dim ok = AllControls(f).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text.Replace("&", "") = "OK")
+                If ok IsNot Nothing Then ok.PerformClick() Else f.Close()
+            Else
+                f.DialogResult = CType(answer, DialogResult)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+        _timer.Dispose()
+    End Sub
+End Class
