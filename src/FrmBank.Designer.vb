@@ -40,7 +40,6 @@ Partial Class FrmBank
         Me.TblBancDataGridView = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewImageColumn1 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.TblBancTableAdapter = New SlipChecks.SlipChecksDataSetTableAdapters.TblBancTableAdapter()
         CType(Me.TblBancBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TblBancBindingNavigator.SuspendLayout()
@@ -179,14 +178,13 @@ Partial Class FrmBank
         Me.TblBancDataGridView.AutoGenerateColumns = False
         Me.TblBancDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TblBancDataGridView.BackgroundColor = System.Drawing.Color.White
-        Me.TblBancDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewImageColumn1})
+        Me.TblBancDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
         Me.TblBancDataGridView.DataSource = Me.TblBancBindingSource
         Me.TblBancDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TblBancDataGridView.Font = New System.Drawing.Font("Calibri", 9.75!)
         Me.TblBancDataGridView.MultiSelect = False
         Me.TblBancDataGridView.Name = "TblBancDataGridView"
         Me.TblBancDataGridView.ReadOnly = True
-        Me.TblBancDataGridView.RowTemplate.Height = 48
         Me.TblBancDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.TblBancDataGridView.TabIndex = 1
         '
@@ -204,15 +202,6 @@ Partial Class FrmBank
         Me.DataGridViewTextBoxColumn2.HeaderText = "Banque"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.ReadOnly = True
-        '
-        'DataGridViewImageColumn1
-        '
-        Me.DataGridViewImageColumn1.DataPropertyName = "logo_banc"
-        Me.DataGridViewImageColumn1.FillWeight = 50.0!
-        Me.DataGridViewImageColumn1.HeaderText = "Logo"
-        Me.DataGridViewImageColumn1.ImageLayout = System.Windows.Forms.DataGridViewImageCellLayout.Zoom
-        Me.DataGridViewImageColumn1.Name = "DataGridViewImageColumn1"
-        Me.DataGridViewImageColumn1.ReadOnly = True
         '
         'TblBancTableAdapter
         '
@@ -262,7 +251,6 @@ Partial Class FrmBank
     Friend WithEvents TblBancDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents TblBancTableAdapter As SlipChecks.SlipChecksDataSetTableAdapters.TblBancTableAdapter
 
 End Class

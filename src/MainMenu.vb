@@ -20,7 +20,8 @@ Public Class MainMenu
 
         End Try
 
-        Application.Exit()
+        ' Mono raises FormClosing again from inside Application.Exit, so it is called once.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
     Private Sub MainMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

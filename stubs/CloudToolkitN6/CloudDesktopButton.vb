@@ -11,7 +11,7 @@ Public Class CloudDesktopButton
     Private _border As BorderStyle = BorderStyle.None
 
     Public Sub New()
-        SetStyle(ControlStyles.Selectable Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
+        SetStyle(ControlStyles.Selectable Or ControlStyles.SupportsTransparentBackColor Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
         TabStop = True
     End Sub
 
