@@ -8,4 +8,4 @@ trap 'rm -rf "$profile"' EXIT
 export LANG=fr_FR.UTF-8 MONO_IOMAP=all XDG_DATA_HOME="$profile/data" XDG_CONFIG_HOME="$profile/config"
 mkdir -p "$XDG_CONFIG_HOME"
 echo "XDG_DESKTOP_DIR=\"$profile/Desktop\"" > "$XDG_CONFIG_HOME/user-dirs.dirs"
-xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/SlipChecks.Tests "$@"
+timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" dotnet test tests/SlipChecks.Tests "$@"

@@ -57,8 +57,10 @@ Public Module TestApp
 
     ''' <summary>Logs in through LoginForm as the first login, which opens the main menu.</summary>
     Public Sub Login(Optional ByVal user As String = "admin", Optional ByVal pass As String = "admin")
+        SlipChecks.My.MyProject.Forms.LoginForm = Nothing
         Dim login = SlipChecks.My.MyProject.Forms.LoginForm
         login.Show()
+        login.CmbCompany.Text = "Ma Société"
         login.TxtUsername.Text = user
         login.TxtPassword.Text = pass
         Handler(login, "OK_Click")
@@ -66,8 +68,10 @@ Public Module TestApp
 
     ''' <summary>Closes every form the test opened, so that the next test gets new ones.</summary>
     Public Sub CloseAll()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
+        Dim forms = SlipChecks.My.MyProject.Forms
+        For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType))
+            Dim instance = forms.GetType().GetField("m_" & p.Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(forms)
+            If instance IsNot Nothing Then p.SetValue(forms, Nothing)
         Next
         Application.DoEvents()
     End Sub
@@ -140,3 +144,32 @@ Public Class Dialogs
         _timer.Dispose()
     End Sub
 End Class
+
+''' <summary>Data entered through the program's own forms, as a user enters it.</summary>
+Public Module Entry
+
+    Public Sub AddBank(ByVal label As String)
+        Using New Dialogs()
+            SlipChecks.My.MyProject.Forms.FrmBank.Action_Save("ADD", label)
+        End Using
+        SlipChecks.My.MyProject.Forms.FrmBank.Dispose()
+    End Sub
+
+    ''' <summary>Adds a cheque in FrmSaveCheck (FrmCheck open), confirmed; returns the dialogs' texts.</summary>
+    Public Function AddCheck(ByVal bank As String, ByVal amount As String, ByVal day As Date, Optional ByVal number As String = "0001") As List(Of String)
+        Dim list = SlipChecks.My.MyProject.Forms.FrmCheck
+        If Not list.Visible Then list.Show()
+        Dim save = SlipChecks.My.MyProject.Forms.FrmSaveCheck
+        save.CmdSave.Tag = "ADD"
+        save.Show()
+        save.CmbBank.Text = bank
+        save.TxtNumCheck.Text = number
+        save.TxtMontant.Text = amount
+        save.DTPDate.Value = day
+        Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Handler(save, "CmdSave_Click")
+            Return answers.Texts
+        End Using
+    End Function
+
+End Module
