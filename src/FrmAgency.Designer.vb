@@ -90,6 +90,7 @@ Partial Class FrmAgency
         Me.V_AgencyBindingNavigator.AddNewItem = Nothing
         Me.V_AgencyBindingNavigator.BindingSource = Me.VAgencyBindingSource
         Me.V_AgencyBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.V_AgencyBindingNavigator.CountItemFormat = "de {0}"
         Me.V_AgencyBindingNavigator.DeleteItem = Nothing
         Me.V_AgencyBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.V_AgencyBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultAgency, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

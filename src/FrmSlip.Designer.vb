@@ -130,6 +130,7 @@ Partial Class FrmSlip
         Me.V_BordereauBindingNavigator.AddNewItem = Nothing
         Me.V_BordereauBindingNavigator.BindingSource = Me.V_BordereauBindingSource
         Me.V_BordereauBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.V_BordereauBindingNavigator.CountItemFormat = "de {0}"
         Me.V_BordereauBindingNavigator.DeleteItem = Nothing
         Me.V_BordereauBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.V_BordereauBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.CmdFilter, Me.ToolStripSeparator3, Me.CmdPrint, Me.ToolStripSeparator2, Me.CmdExit})

@@ -173,3 +173,68 @@ Public Module Entry
     End Function
 
 End Module
+
+''' <summary>The bank, agency, cheques and slips that the slip and report tests start from.</summary>
+Public Module SlipEntry
+
+    ''' <summary>Adds an agency in FrmSaveAgency, confirmed; returns the dialogs' texts.</summary>
+    Public Function AddAgency(ByVal label As String, ByVal bank As String, ByVal rib As String) As List(Of String)
+        Dim save = SlipChecks.My.MyProject.Forms.FrmSaveAgency
+        save.CmdSave.Tag = "ADD"
+        save.Show()
+        save.TxtLibelle.Text = label
+        save.CmbBank.Text = bank
+        save.TxtRIB.Text = rib
+        Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Handler(save, "CmdSave_Click")
+            Return answers.Texts
+        End Using
+    End Function
+
+    ''' <summary>A bank with a logo, an agency and three cheques of 100.5, 200 and 300.25.</summary>
+    Public Sub SlipData()
+        AddBank("BIAT")
+        Dim logo = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".png")
+        Using picture As New Drawing.Bitmap(8, 8)
+            picture.Save(logo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        SlipChecks.My.MyProject.Forms.FrmBank.Show()
+        SlipChecks.My.MyProject.Forms.FrmBank.Save_Logo(logo)
+        SlipChecks.My.MyProject.Forms.FrmBank.Dispose()
+        AddAgency("Centre Urbain", "BIAT", "08123456789012345678")
+        SlipChecks.My.MyProject.Forms.FrmSaveAgency.Dispose()
+        AddCheck("BIAT", "100.5", New Date(2026, 12, 1), "C1")
+        AddCheck("BIAT", "200", New Date(2026, 12, 2), "C2")
+        AddCheck("BIAT", "300.25", New Date(2026, 12, 3), "C3")
+        SlipChecks.My.MyProject.Forms.FrmCheck.Dispose()
+        SlipChecks.My.MyProject.Forms.FrmSaveCheck.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Fills a new slip as FrmSlip.CmdAdd does: the next number, the bank, the agency picked in
+    ''' FrmAddAgency and the cheques picked in FrmCheck; returns the open FrmSaveSLip.
+    ''' </summary>
+    Public Function NewSlip(Optional ByVal pick As Boolean = True) As SlipChecks.FrmSaveSLip
+        Dim slips = SlipChecks.My.MyProject.Forms.FrmSlip
+        If Not slips.Visible Then slips.Show()
+        Dim save = SlipChecks.My.MyProject.Forms.FrmSaveSLip
+        save.CmdSave.Tag = "ADD"
+        slips.GetType().GetMethod("Num_Slip", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(slips, Nothing)
+        save.ListViewAddChecks.Items.Clear()
+        save.TxtTotal.Text = "0.000"
+        save.TxtNbrCheck.Text = "0"
+        save.Show()
+        save.CmbBank.Text = "BIAT"
+        Dim agencies = SlipChecks.My.MyProject.Forms.FrmAddAgency
+        agencies.Show()
+        Handler(agencies, "V_AgencyDataGridView_DoubleClick")
+        If pick Then
+            Dim checks = SlipChecks.My.MyProject.Forms.FrmCheck
+            checks.Show()
+            Handler(checks, "CmdSelect_Click")
+            Handler(checks, "CmdValidate_Click")
+        End If
+        Return save
+    End Function
+
+End Module
