@@ -11,7 +11,7 @@ Public Class FrmCheckUpdates
         Try
             ' Only an exception here stops the worker. A False result still goes on to the
             ' download.
-            If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("www.bing.com") Then
+            If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.update_ping_host) Then
             End If
         Catch ex As Exception
             LogoPictureBox.Image = My.Resources.dislike128
@@ -22,7 +22,7 @@ Public Class FrmCheckUpdates
         ' Now dowload file from the net.
         Try
             Dim client As New WebClient()
-            client.DownloadFile("https://downloads.example/Check%20Updates/Check_Updates_SlipChecks.LOG", My.Settings.str_startup_path & "\Check_Updates_SlipChecks.LOG")
+            client.DownloadFile(My.Settings.update_log_url, My.Settings.str_startup_path & "\Check_Updates_SlipChecks.LOG")
         Catch ex As Exception
             ' A failure whose message starts with this prefix is swallowed. No log is saved, so
             ' RunWorkerCompleted finds no "Version" in the text and reports no connection.

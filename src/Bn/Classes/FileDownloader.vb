@@ -6,7 +6,7 @@ Namespace Bn.Classes
 
     ''' <summary>
     ''' Downloads a list of files over HTTP into LocalDirectory on a background thread, and raises
-    ''' its events on the thread that created it (the form's).
+    ''' its events on the thread that created it (the form's), waiting for their handlers.
     ''' </summary>
     Public Class FileDownloader
 
@@ -129,7 +129,7 @@ Namespace Bn.Classes
         End Sub
 
         Private Sub Raise(ByVal action As Action)
-            _context.Post(Sub(state) action(), Nothing)
+            _context.Send(Sub(state) action(), Nothing)
         End Sub
 
         Private Sub Work()

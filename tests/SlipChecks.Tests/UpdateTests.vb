@@ -1,0 +1,149 @@
+Imports System.Net
+Imports SlipChecks
+Imports SlipChecks.Bn.Classes
+
+Public Class UpdateTests
+
+    ''' <summary>An HTTP server on 127.0.0.1 that serves the given paths until disposed.</summary>
+    Private Class LocalServer
+        Implements IDisposable
+        Public ReadOnly Prefix As String
+        Private ReadOnly _listener As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        Private ReadOnly _thread As Threading.Thread
+
+        Public Sub New(ByVal files As Dictionary(Of String, Byte()))
+            _listener.Start()
+            Prefix = "http://127.0.0.1:" & CType(_listener.LocalEndpoint, IPEndPoint).Port & "/"
+            _thread = New Threading.Thread(Sub()
+                                               Try
+                                                   While True
+                                                       Using client = _listener.AcceptTcpClient(), stream = client.GetStream()
+                                                           Dim request = New StreamReader(stream).ReadLine().Split(" "c)
+                                                           Dim name = request(1).TrimStart("/"c)
+                                                           Dim body = If(files.ContainsKey(name), files(name), New Byte() {})
+                                                           Dim head = Text.Encoding.ASCII.GetBytes(If(files.ContainsKey(name), "HTTP/1.0 200 OK", "HTTP/1.0 404 Not Found") & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                                                           stream.Write(head, 0, head.Length)
+                                                           If request(0) <> "HEAD" Then stream.Write(body, 0, body.Length)
+                                                       End Using
+                                                   End While
+                                               Catch ex As Exception
+                                                   ' stopped
+                                               End Try
+                                           End Sub) With {.IsBackground = True}
+            _thread.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _listener.Stop()
+            _thread.Join(5000)
+        End Sub
+    End Class
+
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim limit = Now.AddSeconds(20)
+        While Not done() AndAlso Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Shared Function CheckWith(ByVal log As String) As String
+        Dim form = SlipChecks.My.MyProject.Forms.FrmCheckUpdates
+        form.Show()
+        WaitFor(Function() Not form.BackgroundWorker1.IsBusy)
+        Dim settle = Now.AddMilliseconds(500)
+        WaitFor(Function() Now > settle)
+        Dim text = form.TextUpdates.Text
+        Dim offered = form.BtnUpdate.Visible
+        CloseAll()
+        Return text & If(offered, "|offered", "")
+    End Function
+
+    <Fact>
+    Public Sub VersionLogIsComparedWithTheRunningVersion()
+        OnUi(Sub()
+                 FreshDatabase()
+                 Dim s = SlipChecks.My.MySettings.Default
+                 s.update_ping_host = "127.0.0.1"
+                 Using server As New LocalServer(New Dictionary(Of String, Byte()) From {
+                         {"same.log", Text.Encoding.Default.GetBytes("SlipChecks Version {1.0}" & vbCrLf)},
+                         {"newer.log", Text.Encoding.Default.GetBytes("SlipChecks Version {1.1}" & vbCrLf & "Corrections" & vbCrLf)}})
+                     s.update_log_url = server.Prefix & "same.log"
+                     Assert.Equal("C'est la version la plus récente.", CheckWith("same"))
+                     s.update_log_url = server.Prefix & "newer.log"
+                     Dim newer = CheckWith("newer")
+                     Assert.Contains("Version {1.1}", newer)
+                     Assert.EndsWith("|offered", newer)
+                 End Using
+                 Assert.Equal("Pas de connexion internet.", CheckWith("none"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadCompletesIntoTheLocalDirectory()
+        OnUi(Sub()
+                 Dim folder = FreshDatabase()
+                 Dim big(300000) As Byte
+                 Dim events As New List(Of String)
+                 Using server As New LocalServer(New Dictionary(Of String, Byte()) From {{"a.bin", big}, {"b.txt", Text.Encoding.ASCII.GetBytes("bonjour")}})
+                     Using New Form()
+                         Dim downloader As New FileDownloader(True)
+                         AddHandler downloader.ProgressChanged, Sub() events.Add("progress")
+                         AddHandler downloader.Completed, Sub() events.Add("completed")
+                         AddHandler downloader.FileDownloadStarted, Sub() events.Add("started " & downloader.CurrentFile.Name)
+                         downloader.LocalDirectory = folder
+                         downloader.Files.Add(New FileDownloader.FileInfo(server.Prefix & "a.bin"))
+                         downloader.Files.Add(New FileDownloader.FileInfo(server.Prefix & "b.txt"))
+                         downloader.Start()
+                         Assert.True(downloader.IsBusy)
+                         WaitFor(Function() events.Contains("completed"))
+                         Assert.Equal(300008L, downloader.TotalSize)
+                         Assert.Equal(100.0, downloader(2))
+                         Assert.False(downloader.IsBusy)
+                     End Using
+                 End Using
+                 Assert.Contains("started a.bin", events)
+                 Assert.Contains("started b.txt", events)
+                 Assert.Contains("progress", events)
+                 Assert.Equal(300001L, New FileInfo(Path.Combine(folder, "a.bin")).Length)
+                 Assert.Equal("bonjour", File.ReadAllText(Path.Combine(folder, "b.txt")))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StoppedDownloadIsCanceledAndItsFilesDeletedWhenAsked()
+        OnUi(Sub()
+                 Dim folder = FreshDatabase()
+                 Dim events As New List(Of String)
+                 Using server As New LocalServer(New Dictionary(Of String, Byte()) From {{"a.bin", New Byte(3000000) {}}})
+                     Using New Form()
+                         Dim downloader As New FileDownloader(False)
+                         AddHandler downloader.FileDownloadStarted, Sub() downloader.Pause()
+                         AddHandler downloader.Canceled, Sub() events.Add("canceled")
+                         AddHandler downloader.Completed, Sub() events.Add("completed")
+                         downloader.DeleteCompletedFilesAfterCancel = True
+                         downloader.LocalDirectory = folder
+                         downloader.Files.Add(New FileDownloader.FileInfo(server.Prefix & "a.bin"))
+                         downloader.Start()
+                         WaitFor(Function() downloader.CanResume)
+                         Assert.True(downloader.CanResume)
+                         downloader.Stop()
+                         WaitFor(Function() events.Count > 0)
+                     End Using
+                 End Using
+                 Assert.Equal({"canceled"}, events.ToArray())
+                 Assert.False(File.Exists(Path.Combine(folder, "a.bin")))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SizesAndTimeLeftAreWrittenForPeople()
+        Assert.Equal("512.00 B", FileDownloader.FormatSizeBinary(512, 2).Replace(",", "."))
+        Assert.Equal("1.5 KiB", FileDownloader.FormatSizeBinary(1536, 1).Replace(",", "."))
+        Assert.Equal("3.00 MiB", FileDownloader.FormatSizeBinary(3 * 1024 * 1024, 2).Replace(",", "."))
+        Assert.Equal("00:00:59", GetTime(59.4))
+        Assert.Equal("01:01:01", GetTime(3661))
+        Assert.Equal("--:--:--", GetTime(1 / 0.0))
+    End Sub
+
+End Class
