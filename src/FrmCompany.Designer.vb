@@ -115,7 +115,6 @@ Partial Class FrmCompany
         '
         Me.TblSocieteBindingSource.DataMember = "TblSociete"
         Me.TblSocieteBindingSource.DataSource = Me.SlipChecksDataSet
-        Me.TblSocieteBindingSource.Sort = "cod_soc"
         '
         'SlipChecksDataSet
         '
@@ -564,7 +563,8 @@ Partial Class FrmCompany
         'LOGOPictureBox
         '
         Me.LOGOPictureBox.BackColor = System.Drawing.Color.White
-        Me.LOGOPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblSocieteBindingSource, "Logo", True))
+        ' Mono formats an empty logo only through a null value that is not Nothing
+        Me.LOGOPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblSocieteBindingSource, "Logo", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.LOGOPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LOGOPictureBox.Location = New System.Drawing.Point(3, 17)
         Me.LOGOPictureBox.Name = "LOGOPictureBox"
@@ -618,6 +618,8 @@ Partial Class FrmCompany
         Me.GBoxRecherche.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
         CType(Me.LOGOPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono refuses a sort before the data set and the binding source have ended their initialisation
+        Me.TblSocieteBindingSource.Sort = "cod_soc"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

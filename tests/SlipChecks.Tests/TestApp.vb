@@ -39,6 +39,11 @@ Public Module TestApp
 
     ''' <summary>A fresh database in its own folder, the licence of this year, the settings' defaults.</summary>
     Public Function FreshDatabase() As String
+        ' The forms read their icons and write the report's logo beside the program, which here
+        ' is the test host's folder.
+        For Each icon In {"addico.ico", "editico.ico"}
+            If Not File.Exists(Path.Combine(Application.StartupPath, icon)) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, icon), Path.Combine(Application.StartupPath, icon))
+        Next
         Dim folder = Path.Combine(Path.GetTempPath(), "slipchecks-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         File.WriteAllBytes(Path.Combine(folder, "SlipChecks.mdb"), SlipChecks.My.Resources.SlipChecks)
@@ -86,6 +91,14 @@ Public Module TestApp
         End Try
     End Sub
 
+    ''' <summary>Clicks the row of the grid whose cell in that column holds the value.</summary>
+    Public Sub SelectRow(ByVal grid As DataGridView, ByVal column As Integer, ByVal value As Object)
+        Application.DoEvents()
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells(column).Value, value))
+        grid.CurrentCell = row.Cells(column)
+        row.Selected = True
+    End Sub
+
     ''' <summary>Reads or writes a form's private field.</summary>
     Public Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
@@ -110,19 +123,32 @@ Public Class Dialogs
     Private ReadOnly _answers As Queue(Of Object)
     Private WithEvents _timer As New System.Windows.Forms.Timer With {.Interval = 50}
 
-    ''' <param name="answers">a DialogResult for a message box, a String for an input box</param>
+    ''' <param name="answers">a DialogResult for a message box, a String for an input box, an
+    ''' Action(Of Form) for one of the program's own dialogs</param>
     Public Sub New(ParamArray answers() As Object)
         _answers = New Queue(Of Object)(answers)
         _timer.Start()
     End Sub
 
+    Private ReadOnly _handled As New HashSet(Of Form)
+
     Private Sub Tick(sender As Object, e As EventArgs) Handles _timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Modal OrElse f.GetType().Assembly Is GetType(ClassCon).Assembly Then Continue For
+            If f.IsDisposed OrElse Not f.Visible OrElse Not f.Modal OrElse _handled.Contains(f) Then Continue For
+            Dim own = f.GetType().Assembly Is GetType(ClassCon).Assembly
+            If own AndAlso Not (_answers.Count > 0 AndAlso TypeOf _answers.Peek() Is Action(Of Form)) Then Continue For
+            _handled.Add(f)
             Dim answer As Object = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
             Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Texts.Add(f.Text & ": " & If(message IsNot Nothing, CStr(message.GetValue(f)), String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))))
-            If TypeOf answer Is String Then
+            If TypeOf answer Is Action(Of Form) Then
+                ' one of the program's own dialogs: the test works in it, then it is closed
+                Dim work = CType(answer, Action(Of Form))
+                f.BeginInvoke(Sub()
+                                  work(f)
+                                  If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                              End Sub)
+            ElseIf TypeOf answer Is String Then
                 Dim box = AllControls(f).OfType(Of TextBox).First()
                 box.Text = CStr(answer)
                 f.DialogResult = DialogResult.OK
