@@ -36,6 +36,9 @@ Public Class SlipTests
                      Assert.Contains("str_rib : 08  |  123  |  45678  |  90  |  12345  |  6  |  78", report)
                      Assert.Contains("N° 1", report)
                      Assert.Contains("str_libsoc : Ma Société", report)
+                     Assert.Equal(100, Forms.FrmReportSLip.ReportViewer1.ZoomPercent)
+                     Forms.FrmReportSLip.CmbZoom.SelectedIndex = 3
+                     Assert.Equal(200, Forms.FrmReportSLip.ReportViewer1.ZoomPercent)
 
                      Forms.FrmReportSLip.Dispose()
                      SlipChecks.My.MySettings.Default.mnt_ltr = "mnt_ltr"
