@@ -48,7 +48,9 @@ Public Module TestApp
         Directory.CreateDirectory(folder)
         File.WriteAllBytes(Path.Combine(folder, "SlipChecks.mdb"), SlipChecks.My.Resources.SlipChecks)
         Dim s = SlipChecks.My.MySettings.Default
-        s.Reset()
+        For Each p As Configuration.SettingsProperty In s.Properties
+            s(p.Name) = Convert.ChangeType(p.DefaultValue, p.PropertyType)
+        Next
         s.str_db_path = folder
         s.str_security = Today.Year
         s.product_key = "XXXX-XXXX-XXXX-XXXX"
