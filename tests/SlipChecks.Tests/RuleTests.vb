@@ -37,6 +37,20 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub MillimesInDigitsKeepThreeDigits()
+        OnUi(Sub()
+                 Using report As New FrmReportSLip()
+                     Dim amount = report.GetType().GetField("str_Mnt", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                     For Each example In {"1250.001| 001 MILLIME", "12.5| 500 MILLIMES", "12.12345| 123 MILLIMES", "1250.0|", "1250|"}
+                         amount.SetValue(report, example.Split("|"c)(0))
+                         report.Get_Dec()
+                         Assert.Equal(example.Split("|"c)(1), Field(report, "StrDec") & "")
+                     Next
+                 End Using
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DatabaseIsInTheChosenFolderElseInTheProgramFolder()
         OnUi(Sub()
                  SlipChecks.My.MySettings.Default.str_db_path = "/srv/partage"
