@@ -80,7 +80,7 @@ Public Class DataTests
              End Sub)
     End Sub
 
-    Private Shared Sub SaveCompany(ByVal code As String, ByVal label As String, Optional ByVal answers As Dialogs = Nothing)
+    Private Shared Sub SaveCompany(ByVal code As String, ByVal label As String)
         Dim save = Forms.FrmSaveCompany
         save.CmdSave.Tag = "ADD"
         save.Show()
@@ -162,7 +162,7 @@ Public Class DataTests
              End Sub)
     End Sub
 
-    Private Shared Sub SaveUser(ByVal login As String, ByVal pass As String, ByVal role As String, ByVal answers As Dialogs)
+    Private Shared Sub SaveUser(ByVal login As String, ByVal pass As String, ByVal role As String)
         Dim save = Forms.FrmSaveUsers
         save.CmdSave.Tag = "ADD"
         save.Show()
@@ -181,9 +181,9 @@ Public Class DataTests
                      Dim users = Forms.FrmUsers
                      users.Show()
                      Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK, DialogResult.OK)
-                         SaveUser("karim", "k1", "Utilisateur", answers)
+                         SaveUser("karim", "k1", "Utilisateur")
                          Assert.Contains("Code Utilisateur : 2", answers.Texts(1))
-                         SaveUser("karim", "k2", "Utilisateur", answers)
+                         SaveUser("karim", "k2", "Utilisateur")
                          Assert.Contains("existe déja", answers.Texts(2))
                      End Using
                      Assert.Equal(2L, Scalar("select count(*) from TblUser"))

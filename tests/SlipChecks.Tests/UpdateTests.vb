@@ -47,7 +47,7 @@ Public Class UpdateTests
         End While
     End Sub
 
-    Private Shared Function CheckWith(ByVal log As String) As String
+    Private Shared Function CheckWith() As String
         Dim form = SlipChecks.My.MyProject.Forms.FrmCheckUpdates
         form.Show()
         WaitFor(Function() Not form.BackgroundWorker1.IsBusy)
@@ -69,13 +69,13 @@ Public Class UpdateTests
                          {"same.log", Text.Encoding.Default.GetBytes("SlipChecks Version {1.0}" & vbCrLf)},
                          {"newer.log", Text.Encoding.Default.GetBytes("SlipChecks Version {1.1}" & vbCrLf & "Corrections" & vbCrLf)}})
                      s.update_log_url = server.Prefix & "same.log"
-                     Assert.Equal("C'est la version la plus récente.", CheckWith("same"))
+                     Assert.Equal("C'est la version la plus récente.", CheckWith())
                      s.update_log_url = server.Prefix & "newer.log"
-                     Dim newer = CheckWith("newer")
+                     Dim newer = CheckWith()
                      Assert.Contains("Version {1.1}", newer)
                      Assert.EndsWith("|offered", newer)
                  End Using
-                 Assert.Equal("Pas de connexion internet.", CheckWith("none"))
+                 Assert.Equal("Pas de connexion internet.", CheckWith())
              End Sub)
     End Sub
 
