@@ -181,7 +181,7 @@ Public Class FrmSaveAgency
         End If
     End Sub
 
-    Private Sub CmbBank_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbBank.TextChanged
+    Private Sub CmbBank_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbBank.TextChanged, CmbBank.SelectedIndexChanged
         If CmbBank.Text <> Nothing Then
             ErrorProvider1.Clear()
             PicMandatoryField3.Show()

@@ -61,7 +61,7 @@ Public Class FrmSaveCheck
         ErrorProvider1.Clear()
     End Sub
 
-    Private Sub CmbBank_TextChanged(sender As Object, e As EventArgs) Handles CmbBank.TextChanged
+    Private Sub CmbBank_TextChanged(sender As Object, e As EventArgs) Handles CmbBank.TextChanged, CmbBank.SelectedIndexChanged
         If CmbBank.Text <> vbNullString Then
             ' Clear removes the errors of every control, not just this one.
             ErrorProvider1.Clear()

@@ -206,7 +206,7 @@ Public Class FrmSaveSLip
         Me.Close()
     End Sub
 
-    Private Sub CmbBank_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbBank.TextChanged
+    Private Sub CmbBank_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbBank.TextChanged, CmbBank.SelectedIndexChanged
         ' Clear removes every error on the form, including the agency error.
         If CmbBank.Text <> Nothing Then
             ErrorProvider1.Clear()

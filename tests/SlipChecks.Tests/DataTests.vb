@@ -189,6 +189,14 @@ Public Class DataTests
                      Assert.Equal(2L, Scalar("select count(*) from TblUser"))
                      Forms.FrmSaveUsers.Close()
 
+                     ' the role search, picked in its list as a click does
+                     users.CmbSearchBy.SelectedIndex = 3
+                     users.TxtSearch.SelectedIndex = users.TxtSearch.FindStringExact("Utilisateur")
+                     Assert.Equal("karim", users.TblUserBindingSource.Cast(Of DataRowView).Single()("User_Login"))
+                     users.TxtSearch.SelectedIndex = users.TxtSearch.FindStringExact("Administrateur")
+                     Assert.Equal("admin", users.TblUserBindingSource.Cast(Of DataRowView).Single()("User_Login"))
+                     Handler(users, "CmdRefresh_Click")
+
                      SelectRow(users.TblUserDataGridView, 1, "karim")
                      Using New Dialogs(Confirm(Sub(f)
                                                    Dim save = CType(f, FrmSaveUsers)

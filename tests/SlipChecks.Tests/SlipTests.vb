@@ -15,6 +15,7 @@ Public Class SlipTests
                      SlipData()
                      Dim save = NewSlip()
                      Assert.Equal("1", save.TxtNumSlip.Text)
+                     Assert.True(save.BtnAgency.Enabled)
                      Assert.Equal("Centre Urbain", save.BtnAgency.Text)
                      Assert.Equal(3, save.ListViewAddChecks.Items.Count)
                      Assert.Equal(600.75D, CDec(save.TxtTotal.Text))

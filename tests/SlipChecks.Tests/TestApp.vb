@@ -252,7 +252,8 @@ Public Module SlipEntry
         save.TxtTotal.Text = "0.000"
         save.TxtNbrCheck.Text = "0"
         save.Show()
-        save.CmbBank.Text = "BIAT"
+        ' picked in the list, as a click does (a drop-down list raises no TextChanged under Mono)
+        save.CmbBank.SelectedIndex = save.CmbBank.FindStringExact("BIAT")
         Dim agencies = SlipChecks.My.MyProject.Forms.FrmAddAgency
         agencies.Show()
         Handler(agencies, "V_AgencyDataGridView_DoubleClick")
