@@ -56,7 +56,7 @@ Public Class FrmReportSLip
         ' paths must resolve to the same logo.jpg or the report shows no image.
         Logo = Application.StartupPath & "\Files-TMP\" & "logo.jpg"
 
-        Dim ms As New MemoryStream(CType(dtb.Rows.Item(0)("logo_banc"), Byte()), True)
+        Dim ms As MemoryStream = If(IsDBNull(dtb.Rows.Item(0)("logo_banc")), Nothing, New MemoryStream(CType(dtb.Rows.Item(0)("logo_banc"), Byte()), True))
         If ms Is Nothing Then
             Beep()
         Else
@@ -174,6 +174,9 @@ Public Class FrmReportSLip
             Me.QueryCheckBindingSource.DataSource = Me.SlipChecksDataSet.QueryCheck.DefaultView
             Me.V_BordereauBindingSource.DataSource = Me.SlipChecksDataSet.V_Bordereau.DefaultView
             Me.TblSocieteBindingSource.DataSource = Me.SlipChecksDataSet.TblSociete.DefaultView
+            ' Under Mono a BindingSource that takes a view resets its RowFilter: filter again.
+            Me.QueryCheckBindingSource.Filter = "numbord= " & FrmSlip.V_BordereauDataGridView.SelectedCells(0).Value
+            Me.V_BordereauBindingSource.Filter = "numbord= " & FrmSlip.V_BordereauDataGridView.SelectedCells(0).Value
 
             ReportViewer1.ShowParameterPrompts = True
 

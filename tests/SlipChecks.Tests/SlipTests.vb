@@ -29,10 +29,32 @@ Public Class SlipTests
                      Assert.Equal(3, slips.QueryCheckBindingSource.Count)
                      Assert.Equal(600.75D, CDec(slips.V_BordereauDataGridView.SelectedCells(2).Value))
 
+                     ' a second slip, at a bank with no logo, with a cheque of its own
+                     AddBank("STB")
+                     AddAgency("Lac", "STB", "10123456789012345678")
+                     AddCheck("STB", "50", New Date(2026, 12, 5), "C4")
+                     Forms.FrmCheck.Dispose()
+                     Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                         Handler(NewSlip(bank:="STB"), "CmdSave_Click")
+                     End Using
+                     Assert.Equal(2, slips.V_BordereauBindingSource.Count)
+
                      ' The form writes the logo under the program folder, which a test host does not have.
                      Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Files-TMP"))
+                     SelectRow(slips.V_BordereauDataGridView, 0, 2)
+                     Dim failure As Exception = Nothing
+                     Dim onFailure As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+                     AddHandler Application.ThreadException, onFailure
+                     Forms.FrmReportSLip.Show()
+                     RemoveHandler Application.ThreadException, onFailure
+                     Assert.Null(failure)
+                     Forms.FrmReportSLip.Dispose()
+                     SelectRow(slips.V_BordereauDataGridView, 0, 1)
                      Forms.FrmReportSLip.Show()
                      Dim report = Forms.FrmReportSLip.ReportViewer1.LocalReport.ToText()
+                     Assert.Contains("| C1 |", report)
+                     Assert.DoesNotContain("| C4 |", report)
+                     Assert.DoesNotContain("Lac", report)
                      Assert.Contains("str_total : SIX CENTS DINARS 750 MILLIMES", report)
                      Assert.Contains("str_rib : 08  |  123  |  45678  |  90  |  12345  |  6  |  78", report)
                      Assert.Contains("N° 1", report)

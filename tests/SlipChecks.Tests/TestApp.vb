@@ -242,7 +242,7 @@ Public Module SlipEntry
     ''' Fills a new slip as FrmSlip.CmdAdd does: the next number, the bank, the agency picked in
     ''' FrmAddAgency and the cheques picked in FrmCheck; returns the open FrmSaveSLip.
     ''' </summary>
-    Public Function NewSlip(Optional ByVal pick As Boolean = True) As SlipChecks.FrmSaveSLip
+    Public Function NewSlip(Optional ByVal pick As Boolean = True, Optional ByVal bank As String = "BIAT") As SlipChecks.FrmSaveSLip
         Dim slips = SlipChecks.My.MyProject.Forms.FrmSlip
         If Not slips.Visible Then slips.Show()
         Dim save = SlipChecks.My.MyProject.Forms.FrmSaveSLip
@@ -253,7 +253,7 @@ Public Module SlipEntry
         save.TxtNbrCheck.Text = "0"
         save.Show()
         ' picked in the list, as a click does (a drop-down list raises no TextChanged under Mono)
-        save.CmbBank.SelectedIndex = save.CmbBank.FindStringExact("BIAT")
+        save.CmbBank.SelectedIndex = save.CmbBank.FindStringExact(bank)
         Dim agencies = SlipChecks.My.MyProject.Forms.FrmAddAgency
         agencies.Show()
         Handler(agencies, "V_AgencyDataGridView_DoubleClick")
