@@ -6,6 +6,7 @@ Public Class FrmDownloader
     Private WithEvents downloader As Bn.Classes.FileDownloader = New FileDownloader(False)
 
     Public Sub btnStart_Click(sender As System.Object, e As System.EventArgs) Handles btnStart.Click
+        txtFilesToDownload.Text = My.Settings.update_file_url
 
         If My.Settings.auto_update = Nothing Then
 

@@ -209,6 +209,17 @@ Namespace My
                 Me("update_log_url") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/SlipChecks/UPDATE-SLIPCHECKS.rar")> _
+        Public Property update_file_url() As String
+            Get
+                Return CType(Me("update_file_url"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("update_file_url") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

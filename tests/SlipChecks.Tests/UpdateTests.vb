@@ -111,28 +111,25 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub StoppedDownloadIsCanceledAndItsFilesDeletedWhenAsked()
+    Public Sub UpdateFromTheSettingIsDownloadedThenStoppedAndItsFilesDeleted()
         OnUi(Sub()
                  Dim folder = FreshDatabase()
-                 Dim events As New List(Of String)
-                 Using server As New LocalServer(New Dictionary(Of String, Byte()) From {{"a.bin", New Byte(3000000) {}}})
-                     Using New Form()
-                         Dim downloader As New FileDownloader(False)
-                         AddHandler downloader.FileDownloadStarted, Sub() downloader.Pause()
-                         AddHandler downloader.Canceled, Sub() events.Add("canceled")
-                         AddHandler downloader.Completed, Sub() events.Add("completed")
-                         downloader.DeleteCompletedFilesAfterCancel = True
-                         downloader.LocalDirectory = folder
-                         downloader.Files.Add(New FileDownloader.FileInfo(server.Prefix & "a.bin"))
-                         downloader.Start()
-                         WaitFor(Function() downloader.CanResume)
-                         Assert.True(downloader.CanResume)
-                         downloader.Stop()
-                         WaitFor(Function() events.Count > 0)
-                     End Using
+                 Using server As New LocalServer(New Dictionary(Of String, Byte()) From {{"UPDATE-SLIPCHECKS.rar", New Byte(3000000) {}}})
+                     SlipChecks.My.MySettings.Default.update_file_url = server.Prefix & "UPDATE-SLIPCHECKS.rar"
+                     Dim form = SlipChecks.My.MyProject.Forms.FrmDownloader
+                     form.cbDeleteCompletedFiles.Checked = True
+                     ' paused once started: a completed download ends the program (End)
+                     AddHandler CType(Field(form, "_downloader"), FileDownloader).FileDownloadStarted, Sub() Handler(form, "btnPauze_Click")
+                     ' as FrmCheckUpdates.BtnUpdate_Click starts it, before the form is shown
+                     form.btnStart_Click(Nothing, Nothing)
+                     WaitFor(Function() form.btnResume.Enabled)
+                     Assert.Equal("Téléchargé " & server.Prefix & "UPDATE-SLIPCHECKS.rar", form.lblStatus.Text)
+                     Assert.True(File.Exists(Path.Combine(folder, "UPDATE-SLIPCHECKS.rar")))
+                     Handler(form, "btnStop_Click")
+                     WaitFor(Function() form.lblStatus.Text = "Téléchargement(s) annulé(s)")
+                     CloseAll()
                  End Using
-                 Assert.Equal({"canceled"}, events.ToArray())
-                 Assert.False(File.Exists(Path.Combine(folder, "a.bin")))
+                 Assert.False(File.Exists(Path.Combine(folder, "UPDATE-SLIPCHECKS.rar")))
              End Sub)
     End Sub
 
