@@ -98,6 +98,7 @@ Partial Class FrmAdmin
         '
         'LblVersion
         '
+        Me.LblVersion.AutoSize = True
         Me.LblVersion.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblVersion.ForeColor = System.Drawing.Color.Red
         Me.LblVersion.Location = New System.Drawing.Point(13, 37)

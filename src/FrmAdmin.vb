@@ -166,15 +166,19 @@ Public Class FrmAdmin
             If MsgBox("Etes-vous sûr que vous voulez modifier l'emplacement de la base de données ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Base de données") = vbYes Then
 
                 ' Saved before the restart so the flag is already written when the new instance
-                ' starts.
+                ' starts: it reads SauveParam.log into the settings.
                 My.Settings.edit_db_location = "edit_db_location"
                 My.Settings.Save()
+                Call Sauve_Param_Global()
+                Dim LogFile As New IO.StreamWriter(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+                LogFile.Write(strSauveParam.ToString & System.Environment.NewLine)
+                LogFile.Close()
 
                 ' Il va falloir le preveniir que l'application va en redémarrer
                 MsgBox("Pour changer l'emplacement de la base données il faut redémarrer l'application", MsgBoxStyle.Information, "Base de données")
                 ' End stops the process at once, so FormClosing and its parameter save do not run
                 ' on this path.
-                Process.Start(Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                Process.Start(Application.ExecutablePath)
                 End
 
             Else

@@ -93,6 +93,8 @@ Public Class AdminTests
                      Dim admin = Forms.FrmAdmin
                      admin.Show()
                      Assert.Equal("Version finale", admin.LblVersion.Text)
+                     ' tall enough for its font: Mono draws nothing in a label too low for its text
+                     Assert.True(admin.LblVersion.Height >= admin.LblVersion.PreferredHeight)
                      Using answers As New Dialogs("AAAA-BBBB-CCCC-DDDD", DialogResult.OK)
                          Handler(admin, "LinkProductKey_LinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
                          Assert.Contains("vérifier la clé de produit", answers.Texts(1))
