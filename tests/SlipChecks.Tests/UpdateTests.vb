@@ -18,12 +18,16 @@ Public Class UpdateTests
                                                Try
                                                    While True
                                                        Using client = _listener.AcceptTcpClient(), stream = client.GetStream()
-                                                           Dim request = New StreamReader(stream).ReadLine().Split(" "c)
-                                                           Dim name = request(1).TrimStart("/"c)
-                                                           Dim body = If(files.ContainsKey(name), files(name), New Byte() {})
-                                                           Dim head = Text.Encoding.ASCII.GetBytes(If(files.ContainsKey(name), "HTTP/1.0 200 OK", "HTTP/1.0 404 Not Found") & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
-                                                           stream.Write(head, 0, head.Length)
-                                                           If request(0) <> "HEAD" Then stream.Write(body, 0, body.Length)
+                                                           Try
+                                                               Dim request = New StreamReader(stream).ReadLine().Split(" "c)
+                                                               Dim name = request(1).TrimStart("/"c)
+                                                               Dim body = If(files.ContainsKey(name), files(name), New Byte() {})
+                                                               Dim head = Text.Encoding.ASCII.GetBytes(If(files.ContainsKey(name), "HTTP/1.0 200 OK", "HTTP/1.0 404 Not Found") & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                                                               stream.Write(head, 0, head.Length)
+                                                               If request(0) <> "HEAD" Then stream.Write(body, 0, body.Length)
+                                                           Catch ex As IOException
+                                                               ' a client that reads only the length closes before the body ends
+                                                           End Try
                                                        End Using
                                                    End While
                                                Catch ex As Exception
