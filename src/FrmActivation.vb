@@ -4,7 +4,7 @@ Imports System.Security.Cryptography
 Public Class FrmActivation
 
     Private Sub FrmActivation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}") & " " & My.Application.Info.Copyright
+        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}") & " " & My.Application.Info.Copyright
         TxtCodeMachine.Text = CpuId()
         TxtProductName.Text = My.Application.Info.AssemblyName
         TxtUsername.Text = Environment.UserName

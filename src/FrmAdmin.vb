@@ -28,7 +28,7 @@ Public Class FrmAdmin
     ''' </summary>
     Private Sub FrmAdmin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}") & " " & My.Application.Info.Copyright
+        TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}") & " " & My.Application.Info.Copyright
 
         ' Permet de chercher la version d'essai
         If My.Settings.product_key = Nothing Then

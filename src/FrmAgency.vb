@@ -256,7 +256,10 @@ Public Class FrmAgency
         Dim rec As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim brush As New LinearGradientBrush(rec, Color.White, Color.Red, LinearGradientMode.Vertical)
         brush.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Agences", New Font("Calibri", 38, FontStyle.Bold), brush, 0, 0)
+        Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
+            e.Graphics.DrawString("Agences", titleFont, brush, 0, 0)
+        End Using
+        brush.Dispose()
         e.Graphics.RotateTransform(-90)
     End Sub
 

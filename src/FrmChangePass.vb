@@ -41,7 +41,7 @@ Public Class FrmChangePass
         Me.Close()
     End Sub
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
-        If TxtOldPass.Text = String.Empty AndAlso TxtNewUser.Enabled = False Then
+        If TxtOldPass.Text = String.Empty OrElse TxtNewUser.Enabled = False Then
             MsgBox("Tapez votre mot de passe SVP", MsgBoxStyle.Critical, "Attention")
             TxtOldPass.Focus()
             Exit Sub
@@ -83,7 +83,7 @@ Public Class FrmChangePass
                 .ExecuteNonQuery()
                 .Parameters.Clear()
             End With
-            MainMenu.LblUsername.Text = TxtNewUser.Text
+            If id = MainMenu.LblUsername.Tag Then MainMenu.LblUsername.Text = TxtNewUser.Text
             MessageBox.Show("Utilisateur modifié avec succès", "Changer mot de passe", MessageBoxButtons.OK, MessageBoxIcon.Information)
             If FrmUsers.Visible Then
                 FrmUsers.TblUserTableAdapter.Fill(FrmUsers.LocationDataSet.TblUser)

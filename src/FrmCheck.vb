@@ -174,7 +174,10 @@ Public Class FrmCheck
         brush = New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
         ' The gradient is rotated, not the text, so the title stays level while its colours turn.
         brush.RotateTransform(a)
-        e.Graphics.DrawString("Chèques", New Font("Calibri", 38, FontStyle.Bold), brush, 0, 0)
+        Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
+            e.Graphics.DrawString("Chèques", titleFont, brush, 0, 0)
+        End Using
+        brush.Dispose()
         e.Graphics.RotateTransform(-90)
     End Sub
 
@@ -365,7 +368,9 @@ Public Class FrmCheck
         ' Index 11 is the numbord column and 0 means the cheque is not on a slip. Every index used
         ' on SelectedCells and Cells assumes the designer column order: 0 idcheck, 3 localite, 4
         ' codagc, 5 numcheck, 6 transcheck, 7 mntcheck, 8 datecheck, 11 numbord, 12 the select
-        ' box. Reordering the grid columns breaks all of them.
+        ' box. Reordering the grid columns breaks all of them. With no row selected there is nothing
+        ' to edit.
+        If QueryCheckDataGridView.SelectedCells.Count = 0 Then Return
         If QueryCheckDataGridView.SelectedCells(11).Value.ToString <> "0" Then
             MsgBox("Vous pouvez pas modifier ce chèque car il appartient à un bordereau", MsgBoxStyle.Critical, "Chèques")
             Return
@@ -421,7 +426,8 @@ Public Class FrmCheck
     End Sub
 
     Private Sub QueryCheckDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QueryCheckDataGridView.CellClick
-        If e.ColumnIndex = 12 Then
+        ' A click on the column header comes with row index -1 and toggles nothing.
+        If e.ColumnIndex = 12 And e.RowIndex >= 0 Then
             ' Toggling happens only in slip mode, when the select column is shown.
             If SlectCheckBox.Visible = True Then
                 ' The grid is read-only, so a click never ticks the box by itself; this handler

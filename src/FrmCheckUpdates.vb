@@ -14,9 +14,12 @@ Public Class FrmCheckUpdates
             If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.update_ping_host) Then
             End If
         Catch ex As Exception
-            LogoPictureBox.Image = My.Resources.dislike128
-            BtnUpdate.Hide()
-            TextUpdates.Text = "Pas de connexion internet."
+            ' DoWork runs on a worker thread: the controls are changed on the form's own thread.
+            Me.Invoke(Sub()
+                          LogoPictureBox.Image = My.Resources.dislike128
+                          BtnUpdate.Hide()
+                          TextUpdates.Text = "Pas de connexion internet."
+                      End Sub)
             Return
         End Try
         ' Now dowload file from the net.
@@ -28,9 +31,11 @@ Public Class FrmCheckUpdates
             ' RunWorkerCompleted finds no "Version" in the text and reports no connection.
             If ex.Message.StartsWith("Le nom distant") Then
             Else
-                LogoPictureBox.Image = My.Resources.dislike128
-                BtnUpdate.Hide()
-                TextUpdates.Text = ex.Message
+                Me.Invoke(Sub()
+                              LogoPictureBox.Image = My.Resources.dislike128
+                              BtnUpdate.Hide()
+                              TextUpdates.Text = ex.Message
+                          End Sub)
                 Return
             End If
         End Try
@@ -55,7 +60,7 @@ Public Class FrmCheckUpdates
             ' Any text without "Version", such as the waiting message or an error message, is
             ' reported as no connection.
             If TextUpdates.Text.Contains("Version") Then
-                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")) Then
+                If TextUpdates.Text.Contains(String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")) Then
                     LogoPictureBox.Image = My.Resources.like128
                     BtnUpdate.Hide()
                     TextUpdates.Text = "C'est la version la plus récente."
@@ -90,7 +95,7 @@ Public Class FrmCheckUpdates
         LogoPictureBox.Image = My.Resources.animatedcat_updates
         TextUpdates.Text = "Veuillez patientez,vérification des mises à jour en cours..."
         LabelProductName.Text = My.Application.Info.Title
-        LabelVersion.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+        LabelVersion.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
         LabelCopyright.Text = My.Application.Info.Copyright
         LabelCompanyName.Text = My.Application.Info.CompanyName
         TextBoxDescription.Text = My.Application.Info.Description

@@ -433,7 +433,10 @@ Public Class FrmCompany
         Dim LinGrBrush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
 
         LinGrBrush.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Société", New Font("Calibri", 38, FontStyle.Bold), LinGrBrush, 0, 0)
+        Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
+            e.Graphics.DrawString("Société", titleFont, LinGrBrush, 0, 0)
+        End Using
+        LinGrBrush.Dispose()
         e.Graphics.RotateTransform(-90)
     End Sub
 

@@ -130,6 +130,11 @@ Public Class FrmDownloader
                 .Start()
                 .WaitForExit()
             End With
+            ' 1 is a warning; from 2 on the archive was not unpacked, so nothing is installed.
+            If install_proc.ExitCode > 1 Then
+                lblStatus.Text = "La mise à jour n'a pas pu être décompressée"
+                Exit Sub
+            End If
 
             Create_Install_File()
             Process.Start(My.Settings.str_startup_path & "\UPDATE-SLIPCHECKS\Install.bat")

@@ -63,15 +63,15 @@ Public Class FrmSaveCheck
 
     Private Sub CmbBank_TextChanged(sender As Object, e As EventArgs) Handles CmbBank.TextChanged, CmbBank.SelectedIndexChanged
         If CmbBank.Text <> vbNullString Then
-            ' Clear removes the errors of every control, not just this one.
-            ErrorProvider1.Clear()
+            ' Only this control's error goes; the amount's stays beside its empty box.
+            ErrorProvider1.SetError(CmbBank, "")
             PicMandatoryField1.Show()
         End If
     End Sub
 
     Private Sub TxtMontant_TextChanged(sender As Object, e As EventArgs) Handles TxtMontant.TextChanged
         If TxtMontant.Text <> vbNullString Then
-            ErrorProvider1.Clear()
+            ErrorProvider1.SetError(TxtMontant, "")
             PicMandatoryField2.Show()
         End If
     End Sub

@@ -195,7 +195,10 @@ Public Class FrmSlip
         ' The gradient is rotated by the value the tick handler increases by one each time, which
         ' makes the colours turn.
         degrade.RotateTransform(a)
-        e.Graphics.DrawString("Bordereaux", New Font("Calibri", 38, FontStyle.Bold), degrade, 0, 0)
+        Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
+            e.Graphics.DrawString("Bordereaux", titleFont, degrade, 0, 0)
+        End Using
+        degrade.Dispose()
         e.Graphics.RotateTransform(-90.0F)
     End Sub
 
@@ -404,8 +407,9 @@ Public Class FrmSlip
             FrmSaveSLip.TxtNbrCheck.Text = .SelectedCells(3).Value.ToString
         End With
 
+        ' Emptied first, so that a slip without cheques keeps none of an earlier slip's.
+        FrmSaveSLip.ListViewAddChecks.Items.Clear()
         If QueryCheckDataGridView.Rows.Count <> 0 Then
-            FrmSaveSLip.ListViewAddChecks.Items.Clear()
             For index As Integer = 0 To QueryCheckDataGridView.Rows.Count - 1
                 ' Cells 0, 7 and 8 of the check grid are idcheck, mntcheck and datecheck. idcheck
                 ' goes first because Action_Save reads it from the first subitem.

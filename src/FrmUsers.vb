@@ -249,7 +249,10 @@ Public Class FrmUsers
         Dim r As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         grad = New LinearGradientBrush(r, Color.White, Color.Red, LinearGradientMode.Vertical)
         grad.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Utilisateurs", New Font("Calibri", 38, FontStyle.Bold), grad, 0, 0)
+        Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
+            e.Graphics.DrawString("Utilisateurs", titleFont, grad, 0, 0)
+        End Using
+        grad.Dispose()
         e.Graphics.RotateTransform(-90)
     End Sub
 

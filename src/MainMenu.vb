@@ -2,8 +2,7 @@ Public Class MainMenu
 
     Private Sub MainMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' All errors are swallowed so that Application.Exit still runs. A failed save or log write
-        ' is silent.
+        ' A failed save or log write is shown, and Application.Exit still runs.
         Try
 
             '‹ Save All Parameters in File ›
@@ -17,7 +16,8 @@ Public Class MainMenu
             SW.Close()
 
         Catch ex As Exception
-
+            ' shown once: the pass from Application.Exit below repeats the same save
+            If e.CloseReason <> CloseReason.ApplicationExitCall Then MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)
         End Try
 
         ' Mono raises FormClosing again from inside Application.Exit, so it is called once.
@@ -33,7 +33,7 @@ Public Class MainMenu
 
         '‹ Display Label Informations ›
         Me.Text = My.Application.Info.Title
-        Me.TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+        Me.TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
         Me.TxtCopyright.Text = My.Application.Info.Copyright
 
         '‹ Show Hour On The View
@@ -69,9 +69,9 @@ Public Class MainMenu
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' The timer ticks every 1000 ms, but the label is only rewritten when the seconds read 00,
-        ' so about once a minute.
-        If TimeOfDay.Second.ToString("00") = "00" Then
+        ' The timer ticks every 1000 ms, but the label is only rewritten when the minute it shows
+        ' has passed, so about once a minute.
+        If Not LblDateTime.Text.EndsWith(" - " & TimeOfDay.ToShortTimeString) Then
             LblDateTime.Text = Today.ToLongDateString.ToUpper & " - " & TimeOfDay.ToShortTimeString
         End If
 

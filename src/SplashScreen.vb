@@ -9,7 +9,7 @@ Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As System.EventArg
     My.Settings.Save()
     'Set up the dialog text at runtime according to the application's assembly information.  
 
-    Version.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString.Substring(0, 3) & "}")
+    Version.Text = String.Format("Version {0}", "{" & My.Application.Info.Version.ToString(2) & "}")
 
     Copyright.Text = My.Application.Info.Copyright
 

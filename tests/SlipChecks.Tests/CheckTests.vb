@@ -64,6 +64,10 @@ Public Class CheckTests
                      checks.StartWithRadioButton.Checked = True
                      checks.TxtSearch.Text = "B"
                      Assert.Equal(1, checks.QueryCheckBindingSource.Count)
+                     ' Modifier with nothing listed opens nothing
+                     checks.TxtSearch.Text = "zz"
+                     Handler(checks, "CmdEdit_Click")
+                     Assert.False(SlipChecks.My.MyProject.Forms.FrmSaveCheck.Visible)
                      checks.TxtSearch.Text = ""
                      Assert.Equal(3, checks.QueryCheckBindingSource.Count)
 

@@ -208,6 +208,19 @@ Public Class DataTests
                      End Using
                      Assert.Equal("Administrateur", Scalar("select Ty_pe from TblUser where User_Login = 'karim'"))
 
+                     ' karim's password changed by the administrator, who stays the one logged in
+                     SelectRow(users.TblUserDataGridView, 1, "karim")
+                     Using New Dialogs(Confirm(Sub(f)
+                                                   Dim change = CType(f, FrmChangePass)
+                                                   change.TxtOldPass.Text = "k1"
+                                                   change.TxtNewPass.Text = "k2"
+                                                   Handler(change, "CmdSave_Click")
+                                               End Sub), DialogResult.OK)
+                         Handler(users, "CmdChangePass_Click")
+                     End Using
+                     Assert.Equal("k2", Scalar("select Pass from TblUser where User_Login = 'karim'"))
+                     Assert.Equal("admin", Forms.MainMenu.LblUsername.Text)
+
                      Dim shown As String = Nothing
                      SelectRow(users.TblUserDataGridView, 1, "karim")
                      Using New Dialogs(Confirm(Sub(f) shown = CType(f, FrmViewUsers).TxtUsername.Text & "/" & CType(f, FrmViewUsers).TxtType.Text))
@@ -246,6 +259,14 @@ Public Class DataTests
                      change.TxtOldPass.Text = "k1"
                      Assert.True(change.TxtNewPass.Enabled)
                      change.TxtNewPass.Text = "k2"
+                     ' the old password made wrong again after the new one was typed
+                     change.TxtOldPass.Text = "k1x"
+                     Using answers As New Dialogs(DialogResult.OK)
+                         Handler(change, "CmdSave_Click")
+                         Assert.Contains("Tapez votre mot de passe", answers.Texts(0))
+                     End Using
+                     Assert.Equal("k1", Scalar("select Pass from TblUser where User_Login = 'karim'"))
+                     change.TxtOldPass.Text = "k1"
                      Using New Dialogs(DialogResult.OK)
                          Handler(change, "CmdSave_Click")
                      End Using

@@ -20,6 +20,10 @@ Public Class SlipTests
                      Assert.Equal(3, save.ListViewAddChecks.Items.Count)
                      Assert.Equal(600.75D, CDec(save.TxtTotal.Text))
                      Assert.Equal("3", save.TxtNbrCheck.Text)
+                     ' a click on the select column's header, raised as Windows raises it (row -1)
+                     Forms.FrmCheck.Show()
+                     Handler(Forms.FrmCheck, "QueryCheckDataGridView_CellClick", New DataGridViewCellEventArgs(12, -1))
+                     Forms.FrmCheck.Dispose()
                      Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
                          Handler(save, "CmdSave_Click")
                      End Using
@@ -105,11 +109,33 @@ Public Class SlipTests
                      Assert.Equal("2", edit.TxtNbrCheck.Text)
                      edit.Dispose()
 
+                     ' slip 1 opened in Modifier and left, then slip 2 (no cheques) opened and saved
+                     Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                         Handler(NewSlip(False), "CmdSave_Click")
+                     End Using
+                     Dim listed As Integer = -1
+                     SelectRow(slips.V_BordereauDataGridView, 0, 1)
+                     Handler(slips, "V_BordereauDataGridView_CellClick", New DataGridViewCellEventArgs(0, 0))
+                     Using New Dialogs(New Action(Of Form)(Sub(f) listed = CType(f, FrmSaveSLip).ListViewAddChecks.Items.Count))
+                         Handler(slips, "CmdEdit_Click")
+                     End Using
+                     Assert.Equal(2, listed)
+                     SelectRow(slips.V_BordereauDataGridView, 0, 2)
+                     Handler(slips, "V_BordereauDataGridView_CellClick", New DataGridViewCellEventArgs(0, 1))
+                     Using New Dialogs(New Action(Of Form)(Sub(f)
+                                                               listed = CType(f, FrmSaveSLip).ListViewAddChecks.Items.Count
+                                                               Handler(f, "CmdSave_Click")
+                                                           End Sub), DialogResult.Yes, DialogResult.OK)
+                         Handler(slips, "CmdEdit_Click")
+                     End Using
+                     Assert.Equal(0, listed)
+                     Assert.Equal(2L, Scalar("select count(*) from TblCheck where numbord = 1"))
+
                      Handler(slips, "CmdRefresh_Click")
                      Using New Dialogs(DialogResult.Yes, DialogResult.OK)
                          Handler(slips, "CmdDelete_Click")
                      End Using
-                     Assert.Equal(0L, Scalar("select count(*) from TblBordereau"))
+                     Assert.Equal(0L, Scalar("select count(*) from TblBordereau where numbord = 1"))
                      Assert.Equal(0L, Scalar("select count(*) from TblCheck where numbord <> 0"))
                  Finally
                      CloseAll()

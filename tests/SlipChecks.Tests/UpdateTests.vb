@@ -138,6 +138,26 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub UpdateThatCannotBeUnpackedIsNotInstalled()
+        OnUi(Sub()
+                 Dim folder = FreshDatabase()
+                 Try
+                     Using server As New LocalServer(New Dictionary(Of String, Byte()) From {{"UPDATE-SLIPCHECKS.rar", Text.Encoding.ASCII.GetBytes("pas une archive")}})
+                         SlipChecks.My.MySettings.Default.update_file_url = server.Prefix & "UPDATE-SLIPCHECKS.rar"
+                         Dim form = SlipChecks.My.MyProject.Forms.FrmDownloader
+                         form.btnStart_Click(Nothing, Nothing)
+                         WaitFor(Function() form.lblStatus.Text.StartsWith("La mise à jour"))
+                         Assert.Equal("La mise à jour n'a pas pu être décompressée", form.lblStatus.Text)
+                     End Using
+                     Assert.False(File.Exists(Path.Combine(folder, "UPDATE-SLIPCHECKS", "Install.bat")))
+                 Finally
+                     CloseAll()
+                     File.Delete(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+                 End Try
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SizesAndTimeLeftAreWrittenForPeople()
         Assert.Equal("512.00 B", FileDownloader.FormatSizeBinary(512, 2).Replace(",", "."))
         Assert.Equal("1.5 KiB", FileDownloader.FormatSizeBinary(1536, 1).Replace(",", "."))
