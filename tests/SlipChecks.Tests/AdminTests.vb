@@ -1,6 +1,6 @@
 Imports SlipChecks
 
-''' <summary>Settings (J11), administration (J12) and activation (J13).</summary>
+''' <summary>Settings, administration and activation.</summary>
 Public Class AdminTests
 
     Private Shared Function Forms() As SlipChecks.My.MyProject.MyForms

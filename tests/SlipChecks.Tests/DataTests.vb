@@ -1,6 +1,6 @@
 Imports SlipChecks
 
-''' <summary>Agencies (J5), companies (J6) and users (J10), through their own forms.</summary>
+''' <summary>Agencies, companies and users, through their own forms.</summary>
 Public Class DataTests
 
     Private Shared Function Forms() As SlipChecks.My.MyProject.MyForms
