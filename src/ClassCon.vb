@@ -8,7 +8,7 @@ Module ClassCon
     Public SQLread As OleDbDataReader
 
     ' Angle de rotation des titres animés
-    Public a As Integer
+    Public TitleAngle As Integer
 
     ' Boîte aux lettres de FrmMailAddress
     Public StrSMTP As String

@@ -249,13 +249,13 @@ Public Class FrmAgency
         ' RotateTransform takes degrees, so at the 35 ms interval the gradient turns one degree
         ' per tick, about 28 degrees a second.
         EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.TitleAngle += 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rec As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim brush As New LinearGradientBrush(rec, Color.White, Color.Red, LinearGradientMode.Vertical)
-        brush.RotateTransform(ClassCon.a)
+        brush.RotateTransform(ClassCon.TitleAngle)
         Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
             e.Graphics.DrawString("Agences", titleFont, brush, 0, 0)
         End Using

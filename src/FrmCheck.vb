@@ -165,7 +165,7 @@ Public Class FrmCheck
         EtiPendu.Refresh()
         ' Each 35 ms tick advances the counter by one, which the paint handler uses as the
         ' gradient angle. That is about 28 degrees per second.
-        a = a + 1
+        TitleAngle = TitleAngle + 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
@@ -173,7 +173,7 @@ Public Class FrmCheck
         Dim rect As Rectangle = New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         brush = New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
         ' The gradient is rotated, not the text, so the title stays level while its colours turn.
-        brush.RotateTransform(a)
+        brush.RotateTransform(TitleAngle)
         Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
             e.Graphics.DrawString("Chèques", titleFont, brush, 0, 0)
         End Using

@@ -417,7 +417,7 @@ Public Class FrmCompany
         EtiPendu.Refresh()
         ' The value added to here is read as the gradient angle in Rafraichisement. At one degree
         ' per 35 ms tick, a full turn takes 360 × 35 ms ≈ 12.6 s.
-        ClassCon.a += 1
+        ClassCon.TitleAngle += 1
     End Sub
 
     ''' <summary>
@@ -432,7 +432,7 @@ Public Class FrmCompany
         Dim rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Dim LinGrBrush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
 
-        LinGrBrush.RotateTransform(ClassCon.a)
+        LinGrBrush.RotateTransform(ClassCon.TitleAngle)
         Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
             e.Graphics.DrawString("Société", titleFont, LinGrBrush, 0, 0)
         End Using

@@ -184,7 +184,7 @@ Public Class FrmSlip
     ''' </summary>
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        a = a + 1
+        TitleAngle = TitleAngle + 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
@@ -194,7 +194,7 @@ Public Class FrmSlip
         degrade = New Drawing2D.LinearGradientBrush(RectangleAnime, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
         ' The gradient is rotated by the value the tick handler increases by one each time, which
         ' makes the colours turn.
-        degrade.RotateTransform(a)
+        degrade.RotateTransform(TitleAngle)
         Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
             e.Graphics.DrawString("Bordereaux", titleFont, degrade, 0, 0)
         End Using

@@ -241,14 +241,14 @@ Public Class FrmUsers
 
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        ClassCon.a = ClassCon.a + 1
+        ClassCon.TitleAngle = ClassCon.TitleAngle + 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim grad As LinearGradientBrush
         Dim r As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         grad = New LinearGradientBrush(r, Color.White, Color.Red, LinearGradientMode.Vertical)
-        grad.RotateTransform(ClassCon.a)
+        grad.RotateTransform(ClassCon.TitleAngle)
         Using titleFont As New Font("Calibri", 38, FontStyle.Bold)
             e.Graphics.DrawString("Utilisateurs", titleFont, grad, 0, 0)
         End Using
