@@ -309,40 +309,30 @@ Public Class FrmReportSLip
         Select Case CmbZoom.SelectedIndex
             Case 0
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.PageWidth
-                Exit Select
             Case 1
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.FullPage
-                Exit Select
             Case 2
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 500
-                Exit Select
             Case 3
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 200
-                Exit Select
             Case 4
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 150
-                Exit Select
             Case 5
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 100
-                Exit Select
             Case 6
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 75
-                Exit Select
             Case 7
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 50
-                Exit Select
             Case 8
                 ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
                 ReportViewer1.ZoomPercent = 25
-                Exit Select
         End Select
-        Dim ua As Integer
 
     End Sub
 
