@@ -86,7 +86,7 @@ Public Class FrmChangePass
             If id = MainMenu.LblUsername.Tag Then MainMenu.LblUsername.Text = TxtNewUser.Text
             MessageBox.Show("Utilisateur modifié avec succès", "Changer mot de passe", MessageBoxButtons.OK, MessageBoxIcon.Information)
             If FrmUsers.Visible Then
-                FrmUsers.TblUserTableAdapter.Fill(FrmUsers.LocationDataSet.TblUser)
+                FrmUsers.TblUserTableAdapter.Fill(FrmUsers.SlipChecksDataSet.TblUser)
             End If
             Me.Close()
         Catch ex As Exception

@@ -43,7 +43,7 @@ Partial Class FrmUsers
         Me.PicArticle = New System.Windows.Forms.PictureBox()
         Me.TblUserBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.TblUserBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.LocationDataSet = New SlipChecks.SlipChecksDataSet()
+        Me.SlipChecksDataSet = New SlipChecks.SlipChecksDataSet()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
         Me.CmdAdd = New System.Windows.Forms.ToolStripButton()
         Me.CmdEdit = New System.Windows.Forms.ToolStripButton()
@@ -77,7 +77,7 @@ Partial Class FrmUsers
         CType(Me.TblUserBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TblUserBindingNavigator.SuspendLayout()
         CType(Me.TblUserBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LocationDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SlipChecksDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TblUserDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -263,13 +263,13 @@ Partial Class FrmUsers
         '
         Me.TblUserBindingSource.AllowNew = True
         Me.TblUserBindingSource.DataMember = "TblUser"
-        Me.TblUserBindingSource.DataSource = Me.LocationDataSet
+        Me.TblUserBindingSource.DataSource = Me.SlipChecksDataSet
         Me.TblUserBindingSource.Filter = ""
         '
-        'LocationDataSet
+        'SlipChecksDataSet
         '
-        Me.LocationDataSet.DataSetName = "locationDataSet"
-        Me.LocationDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.SlipChecksDataSet.DataSetName = "locationDataSet"
+        Me.SlipChecksDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'BindingNavigatorCountItem
         '
@@ -547,7 +547,7 @@ Partial Class FrmUsers
         Me.TblUserBindingNavigator.ResumeLayout(False)
         Me.TblUserBindingNavigator.PerformLayout()
         CType(Me.TblUserBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LocationDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SlipChecksDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblUserDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -565,7 +565,7 @@ Partial Class FrmUsers
     Friend WithEvents ContainsExactRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents ContainsRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents StartWithRadioButton As System.Windows.Forms.RadioButton
-    Friend WithEvents LocationDataSet As SlipChecks.SlipChecksDataSet
+    Friend WithEvents SlipChecksDataSet As SlipChecks.SlipChecksDataSet
     Friend WithEvents TblUserBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TblUserTableAdapter As SlipChecks.SlipChecksDataSetTableAdapters.TblUserTableAdapter
     Friend WithEvents TableAdapterManager As SlipChecks.SlipChecksDataSetTableAdapters.TableAdapterManager

@@ -12,7 +12,7 @@ Public Class FrmUsers
 
     Private Sub Load_Data()
         TblUserBindingSource.Filter = Nothing
-        TblUserTableAdapter.Fill(LocationDataSet.TblUser)
+        TblUserTableAdapter.Fill(SlipChecksDataSet.TblUser)
     End Sub
 
     Sub Action_Save()
