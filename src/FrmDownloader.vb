@@ -125,7 +125,7 @@ Public Class FrmDownloader
             Dim install_proc As New Process
             With install_proc
                 .StartInfo.FileName = "winrar.exe"
-                .StartInfo.Arguments = " x -y " + Chr(34) + My.Settings.str_startup_path & "\" & String.Concat("UPDATE-SLIPCHECKS.rar") + Chr(34) + " " + Chr(34) + My.Settings.str_startup_path + Chr(34)
+                .StartInfo.Arguments = " x -y " + ControlChars.Quote + My.Settings.str_startup_path & "\UPDATE-SLIPCHECKS.rar" + ControlChars.Quote + " " + ControlChars.Quote + My.Settings.str_startup_path + ControlChars.Quote
                 .StartInfo.WindowStyle = ProcessWindowStyle.Hidden
                 .Start()
                 .WaitForExit()
@@ -184,10 +184,10 @@ Public Class FrmDownloader
 
 
     Public Sub Create_Install_File()
-        Dim str_filePath As String = My.Settings.str_startup_path + "\" + String.Concat("UPDATE-SLIPCHECKS\Install.bat")
+        Dim str_filePath As String = My.Settings.str_startup_path + "\UPDATE-SLIPCHECKS\Install.bat"
         Dim oWrite As New IO.StreamWriter(str_filePath)
         With oWrite
-            .WriteLine("timeout 5" + vbNewLine + "xcopy /E/Y " + Chr(34) + My.Settings.str_startup_path + "\UPDATE-SLIPCHECKS\UPDATE\*.*" + Chr(34) + " " + Chr(34) + My.Settings.str_startup_path + Chr(34) + vbNewLine + "START " + Chr(34) + "Optima SlipChecks" + Chr(34) + " " + Chr(34) + My.Settings.str_startup_path + "\Optima SlipChecks.exe" + Chr(34) + vbNewLine + "exit")
+            .WriteLine("timeout 5" + vbNewLine + "xcopy /E/Y " + ControlChars.Quote + My.Settings.str_startup_path + "\UPDATE-SLIPCHECKS\UPDATE\*.*" + ControlChars.Quote + " " + ControlChars.Quote + My.Settings.str_startup_path + ControlChars.Quote + vbNewLine + "START " + ControlChars.Quote + "Optima SlipChecks" + ControlChars.Quote + " " + ControlChars.Quote + My.Settings.str_startup_path + "\Optima SlipChecks.exe" + ControlChars.Quote + vbNewLine + "exit")
         End With
 
         oWrite.Close()
