@@ -23,7 +23,7 @@ Public Class FrmCompany
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub FrmAgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FrmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Load_Data()
         TxtSearch.Text = Nothing
         ' Clearing Tag leaves no search column until one is picked again.

@@ -209,7 +209,7 @@ Public Class FrmSlip
     '============================================================================================
 #Region "Shortcut Key Form"
 
-    Private Sub FrmCheck_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub FrmSlip_ShortcutKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 ' This handler and FrmSlip_KeyDown both handle the same event; KeyPreview lets the
