@@ -199,8 +199,7 @@ Public Class FrmCompany
         ' Indexes follow the order of CmbSearchBy.Items, and each case stores the matching column
         ' name in Tag for the filter. Reordering Items means reordering these cases. Index -1
         ' matches no case and leaves Tag unchanged.
-        Dim i As Integer = CmbSearchBy.SelectedIndex
-        Select Case i
+        Select Case CmbSearchBy.SelectedIndex
             Case 0
                 CmbSearchBy.Tag = "cod_soc"
                 ContainsRadioButton.Checked = True
@@ -499,32 +498,32 @@ Public Class FrmCompany
                 LOGOPictureBox.Image = img
 
                 'Enregistrer
-                Dim dataset As DataTable
+                Dim table As DataTable
                 Dim sqlcmd As OleDbCommand
                 Dim adapter As OleDbDataAdapter
                 Dim builder As OleDbCommandBuilder
 
-                dataset = New DataTable
+                table = New DataTable
                 ' OleDbCommandBuilder derives its UPDATE from this SELECT, which has to return the
                 ' key column for the update to be generated.
                 sqlcmd = New OleDbCommand("select * from TblSociete where cod_soc =?", sqlcon)
                 sqlcmd.Parameters.AddWithValue("@cod_soc", TblSocieteDataGridView.SelectedCells(0).Value)
                 adapter = New OleDbDataAdapter(sqlcmd)
                 builder = New OleDbCommandBuilder(adapter)
-                adapter.Fill(dataset)
+                adapter.Fill(table)
 
                 'Transformer l'image en bytes
                 Dim imageData As Byte() = File.ReadAllBytes(dia.FileName)
 
                 Dim r As DataRow
                 'Enregistrer
-                r = dataset.Rows(0)
-                r("Logo") = imageData.ToArray()
+                r = table.Rows(0)
+                r("Logo") = imageData
 
                 Windows.Forms.Application.DoEvents()
                 ' The form's bound table is not refilled here. The picture box shows the image set
                 ' above until the next Load_Data.
-                adapter.Update(dataset)
+                adapter.Update(table)
 
             Catch ex As Exception
                 MsgBox(ex.Message, vbCritical, My.Application.Info.Title)

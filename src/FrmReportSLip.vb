@@ -243,9 +243,8 @@ Public Class FrmReportSLip
         ' With mnt_ltr empty, only the integer part goes to EnTexte and the millimes are appended
         ' as digits by Get_Dec. Otherwise the whole amount, decimals included, is converted.
         If My.Settings.mnt_ltr = Nothing Then
-            Dim tstr As String = str_Mnt
             ' supprimer les point 's'il en reste
-            MyMontant = Replace(tstr.Split(".")(0), ".", Sep)
+            MyMontant = Replace(str_Mnt.Split(".")(0), ".", Sep)
 
         Else
             MyMontant = Replace(str_Mnt, ".", Sep)
@@ -271,9 +270,8 @@ Public Class FrmReportSLip
 
         StrDec = Nothing
         If str_Mnt.Contains(".") Then
-            Dim tstr As String = str_Mnt
             ' supprimer les point 's'il en reste
-            Dim lsearch() As String = tstr.Split(".")
+            Dim lsearch() As String = str_Mnt.Split(".")
             If Not lsearch(1) = Nothing AndAlso Not Val(lsearch(1)) = "0" Then
                 If lsearch(1).PadRight(3, "0") = "001" Then
                     StrDec = " " + lsearch(1).PadRight(3, "0").Substring(0, 3) + " MILLIME"
