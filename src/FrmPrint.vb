@@ -1,4 +1,3 @@
-Imports SlipChecks.Cls
 Imports System.Drawing.Printing
 
 Public Class FrmPrint

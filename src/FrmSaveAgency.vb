@@ -1,5 +1,4 @@
 Option Explicit On
-Imports MySql.Data.MySqlClient
 Public Class FrmSaveAgency
 
     ''' <summary>
