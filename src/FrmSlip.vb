@@ -522,7 +522,7 @@ Public Class FrmSlip
     '                    NAVIGATE ON DATAGRIDVIEW
     '============================================================================================
 #Region "Shortcut DataGridView"
-    Private Sub V_BordereauDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles V_BordereauDataGridView.KeyDown
+    Private Sub V_BordereauDataGridView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles V_BordereauDataGridView.KeyUp
         If Me.BindingNavigatorCountItem.Text <> "de 0" Then
             QueryCheckBindingSource.Filter = "numbord=" & V_BordereauDataGridView.SelectedCells(0).Value
             QueryCheckTableAdapter.Fill(SlipChecksDataSet.QueryCheck)

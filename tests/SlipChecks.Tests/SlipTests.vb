@@ -43,6 +43,17 @@ Public Class SlipTests
                      End Using
                      Assert.Equal(2, slips.V_BordereauBindingSource.Count)
 
+                     ' the Down key, sent to the grid as the keyboard sends it, moves to slip 2 and shows its cheque
+                     SelectRow(slips.V_BordereauDataGridView, 0, 1)
+                     Handler(slips, "V_BordereauDataGridView_CellClick", New DataGridViewCellEventArgs(0, 0))
+                     For Each message In {&H100, &H101}
+                         Dim key = Windows.Forms.Message.Create(slips.V_BordereauDataGridView.Handle, message, New IntPtr(Keys.Down), IntPtr.Zero)
+                         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(slips.V_BordereauDataGridView, {key})
+                     Next
+                     Assert.Equal(2, slips.V_BordereauDataGridView.SelectedCells(0).Value)
+                     Assert.Equal(1, slips.QueryCheckBindingSource.Count)
+                     Assert.Equal("C4", slips.QueryCheckBindingSource(0)("numcheck"))
+
                      ' The form writes the logo under the program folder, which a test host does not have.
                      Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Files-TMP"))
                      SelectRow(slips.V_BordereauDataGridView, 0, 2)
